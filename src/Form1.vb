@@ -145,7 +145,7 @@ Public Class Form1
             Exit Sub
         End If
         ProgressBar1.Minimum = 1
-        ProgressBar1.Maximum = FileNames.Count - 1
+        ProgressBar1.Maximum = FileNames.Count
 
         Dim pcnt As Integer = 0
         Dim cnt As Integer
@@ -174,9 +174,6 @@ Public Class Form1
                                 ' Move does not overwrite; if the target name already exists the
                                 ' move fails and is skipped.
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
-                                ' Removes the first list entry with this text, which may be a
-                                ' different file that has the same name.
-                                ListBox1.Items.Remove(FileNames.Item(i))
                             End If
                         End If
                     ElseIf ComboBoxs(cnt).SelectedIndex = 1 Then
@@ -196,7 +193,6 @@ Public Class Form1
                                 File.Copy(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i), True)
                             Else
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
-                                ListBox1.Items.Remove(FileNames.Item(i))
                             End If
                         End If
                     ElseIf ComboBoxs(cnt).SelectedIndex = 2 Then
@@ -208,7 +204,6 @@ Public Class Form1
                                 File.Copy(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i), True)
                             Else
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
-                                ListBox1.Items.Remove(FileNames.Item(i))
                             End If
                         End If
                     ElseIf ComboBoxs(cnt).SelectedIndex = 3 Then
@@ -224,7 +219,6 @@ Public Class Form1
                                 File.Copy(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i), True)
                             Else
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
-                                ListBox1.Items.Remove(FileNames.Item(i))
                             End If
                         End If
                     ElseIf ComboBoxs(cnt).SelectedIndex = 4 Then
@@ -236,7 +230,6 @@ Public Class Form1
                                 File.Copy(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i), True)
                             Else
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
-                                ListBox1.Items.Remove(FileNames.Item(i))
                             End If
                         End If
                     ElseIf ComboBoxs(cnt).SelectedIndex = 5 Then
@@ -250,7 +243,6 @@ Public Class Form1
                                 File.Copy(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i), True)
                             Else
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
-                                ListBox1.Items.Remove(FileNames.Item(i))
                             End If
                         End If
                     ElseIf ComboBoxs(cnt).SelectedIndex = 6 Then
@@ -264,7 +256,6 @@ Public Class Form1
                                 File.Copy(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i), True)
                             Else
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
-                                ListBox1.Items.Remove(FileNames.Item(i))
                             End If
                         End If
                     End If
@@ -273,6 +264,16 @@ Public Class Form1
             pcnt += 1
             ProgressBar1.Value = pcnt
         Next
+        ' A moved file leaves all three lists at its own index; one whose move failed stays.
+        If RBtnMove.Checked Then
+            For i = FileNames.Count - 1 To 0 Step -1
+                If Not File.Exists(FullPaths.Item(i)) And Not Directory.Exists(FullPaths.Item(i)) Then
+                    FullPaths.RemoveAt(i)
+                    FileNames.RemoveAt(i)
+                    ListBox1.Items.RemoveAt(i)
+                End If
+            Next
+        End If
         If RBtnCopy.Checked Then
             result = "個のファイルをコピーしました。"
         Else
