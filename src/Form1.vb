@@ -138,7 +138,7 @@ Public Class Form1
         ' move or regex does not stop the remaining files or rules.
         On Error Resume Next
         Dim result As String
-        ' Counts rule matches, not files: in copy mode a file matched by three rules adds three.
+        ' Counts the copies and moves made: in copy mode a file matched by three rules adds three.
         Dim RegResult As String = 0
         If TextBoxDest.Text = "" Then
             MsgBox("あて先フォルダを指定してください")
@@ -156,6 +156,7 @@ Public Class Form1
                 ' A rule with an empty folder name is skipped entirely, even if its condition is
                 ' filled in.
                 If FTextBoxs(cnt).Text <> "" Then
+                    Err.Clear()
                     ' File.Copy and File.Move need the target folder to exist; CreateDirectory
                     ' does nothing if it already exists, so every active rule's folder is created
                     ' whether or not any file matches.
@@ -163,9 +164,6 @@ Public Class Form1
                     If ComboBoxs(cnt).SelectedIndex = 0 Then
                         ' Contains is case sensitive. An empty condition matches every file.
                         If FileNames.Item(i).contains(TextBoxs(cnt).Text) Then
-                            ' The count is raised before the copy or move, so it reflects matches
-                            ' rather than completed transfers.
-                            RegResult += 1
                             If RBtnCopy.Checked Then
                                 ' Copy overwrites an existing target, so two sources with the same
                                 ' name sent to one folder leave only the later one.
@@ -175,6 +173,8 @@ Public Class Form1
                                 ' move fails and is skipped.
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
                             End If
+                            ' Only a copy or move that succeeded is counted.
+                            If Err.Number = 0 Then RegResult += 1
                         End If
                     ElseIf ComboBoxs(cnt).SelectedIndex = 1 Then
                         ' Every comma-separated part must appear in the name: "2023,report"
@@ -188,23 +188,23 @@ Public Class Form1
                             End If
                         Next
                         If RegResult2 = str.Count Then
-                            RegResult += 1
                             If RBtnCopy.Checked Then
                                 File.Copy(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i), True)
                             Else
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
                             End If
+                            If Err.Number = 0 Then RegResult += 1
                         End If
                     ElseIf ComboBoxs(cnt).SelectedIndex = 2 Then
                         ' With an empty condition this matches no file, since every name contains
                         ' the empty string.
                         If Not FileNames.Item(i).contains(TextBoxs(cnt).Text) Then
-                            RegResult += 1
                             If RBtnCopy.Checked Then
                                 File.Copy(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i), True)
                             Else
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
                             End If
+                            If Err.Number = 0 Then RegResult += 1
                         End If
                     ElseIf ComboBoxs(cnt).SelectedIndex = 3 Then
                         ' Escaping keeps characters like "." literal, and the anchors force a
@@ -214,23 +214,23 @@ Public Class Form1
                         Dim m As Match = r.Match(FileNames.Item(i))
 
                         If m.Success Then
-                            RegResult += 1
                             If RBtnCopy.Checked Then
                                 File.Copy(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i), True)
                             Else
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
                             End If
+                            If Err.Number = 0 Then RegResult += 1
                         End If
                     ElseIf ComboBoxs(cnt).SelectedIndex = 4 Then
                         Dim r As New Regex("^" & Regex.Escape(TextBoxs(cnt).Text))
                         Dim m As Match = r.Match(FileNames.Item(i))
                         If m.Success Then
-                            RegResult += 1
                             If RBtnCopy.Checked Then
                                 File.Copy(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i), True)
                             Else
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
                             End If
+                            If Err.Number = 0 Then RegResult += 1
                         End If
                     ElseIf ComboBoxs(cnt).SelectedIndex = 5 Then
                         ' The extension is part of the name, so "ends with" tests against
@@ -238,25 +238,26 @@ Public Class Form1
                         Dim r As New Regex(Regex.Escape(TextBoxs(cnt).Text) & "$")
                         Dim m As Match = r.Match(FileNames.Item(i))
                         If m.Success Then
-                            RegResult += 1
                             If RBtnCopy.Checked Then
                                 File.Copy(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i), True)
                             Else
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
                             End If
+                            If Err.Number = 0 Then RegResult += 1
                         End If
                     ElseIf ComboBoxs(cnt).SelectedIndex = 6 Then
                         ' The pattern is used as typed and is not anchored, so a match anywhere in
                         ' the name counts: "\d+" matches "v2.txt".
                         Dim r As New Regex(TextBoxs(cnt).Text)
                         Dim m As Match = r.Match(FileNames.Item(i))
-                        If m.Success Then
-                            RegResult += 1
+                        ' An invalid pattern matches no file.
+                        If Err.Number = 0 AndAlso m.Success Then
                             If RBtnCopy.Checked Then
                                 File.Copy(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i), True)
                             Else
                                 File.Move(FullPaths.Item(i), TextBoxDest.Text & "\" & FTextBoxs(cnt).Text & "\" & FileNames.Item(i))
                             End If
+                            If Err.Number = 0 Then RegResult += 1
                         End If
                     End If
                 End If

@@ -73,7 +73,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub CopyPutsEachFileInTheFolderOfEveryRuleItMatches()
         Using form = Shown()
-            Dim paths = Drop(form, "report_2023.txt", "notes.md")
+            Dim paths = Drop(form, "report_2023.txt", "notes.md", "gone.md")
+            ' gone.md is listed but deleted before 実行, so its copies fail and are not counted.
+            File.Delete(paths(2))
             Dim dest = Path.Combine(Work, "dest")
             form.TextBoxDest.Text = dest
             form.TextBox1.Text = "2023" : form.TextBoxF1.Text = "contains"
@@ -94,8 +96,8 @@ Public Class Form1Tests
             Assert.Empty(Listed(dest))
             Assert.True(File.Exists(paths(0)) And File.Exists(paths(1)))
             Assert.Equal("7個のファイルをコピーしました。", form.LbResult.Text)
-            Assert.Equal(2, form.ProgressBar1.Maximum)
-            Assert.Equal(2, form.ProgressBar1.Value)
+            Assert.Equal(3, form.ProgressBar1.Maximum)
+            Assert.Equal(3, form.ProgressBar1.Value)
         End Using
     End Sub
 
@@ -116,21 +118,24 @@ Public Class Form1Tests
         Using form = Shown()
             Dim paths = Drop(form, "a.txt", "b.txt", "c.log")
             Dim moved = Path.Combine(Work, "dest", "moved")
-            ' b.txt already stands in the folder, so its move fails and it stays listed.
+            ' b.txt already stands in the folder, so its move fails: it stays listed and is not counted.
             Directory.CreateDirectory(moved)
             File.WriteAllText(Path.Combine(moved, "b.txt"), "")
             form.TextBoxDest.Text = Path.Combine(Work, "dest")
             form.TextBox1.Text = ".txt" : form.ComboBox1.SelectedIndex = 5 : form.TextBoxF1.Text = "moved"
+            ' Rule 2's pattern is invalid, so it takes no file.
+            form.TextBox2.Text = "*.log" : form.ComboBox2.SelectedIndex = 6 : form.TextBoxF2.Text = "bad"
             form.RBtnMove.Checked = True
             form.BtnExcute.PerformClick()
             Assert.False(File.Exists(paths(0)))
             Assert.Equal({"a.txt", "b.txt"}, Listed(moved).OrderBy(Function(n) n))
+            Assert.Empty(Listed(Path.Combine(Work, "dest", "bad")))
             Assert.Equal({"b.txt", "c.log"}, form.ListBox1.Items.Cast(Of String)())
             form.ListBox1.SelectedIndex = 0
             Assert.Equal("Classifier - " & paths(1), form.Text)
             form.ListBox1.SelectedIndex = 1
             Assert.Equal("Classifier - " & paths(2), form.Text)
-            Assert.Equal("2個のファイルを移動しました。", form.LbResult.Text)
+            Assert.Equal("1個のファイルを移動しました。", form.LbResult.Text)
         End Using
     End Sub
 
