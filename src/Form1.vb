@@ -139,7 +139,7 @@ Public Class Form1
         On Error Resume Next
         Dim result As String
         ' Counts the copies and moves made: in copy mode a file matched by three rules adds three.
-        Dim RegResult As String = 0
+        Dim RegResult As Integer = 0
         If TextBoxDest.Text = "" Then
             MsgBox("あて先フォルダを指定してください")
             Exit Sub
