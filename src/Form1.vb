@@ -113,7 +113,7 @@ Public Class Form1
         On Error Resume Next
         ' FileDrop yields the full paths of the dropped items; a dropped folder becomes one entry
         ' under its own name, and its contents are not added.
-        Dim s() As String = DirectCast(e.Data.GetData("FileDrop", False), String())
+        Dim s() As String = DirectCast(e.Data.GetData(DataFormats.FileDrop, False), String())
         Dim FileName As String
         For i As Integer = 0 To s.Length - 1
             FileName = Path.GetFileName(s(i))
