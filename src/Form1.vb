@@ -375,7 +375,6 @@ Public Class Form1
     Private Sub BtnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLoad.Click
         On Error Resume Next
         Dim ofd As New OpenFileDialog()
-        Dim fileName As String
         ofd.Filter = "clsファイル(*.cls)|*.cls"
         ofd.InitialDirectory = Application.StartupPath & "\cls"
         ofd.Title = "読み込む条件ファイルを選択してください"
@@ -384,8 +383,7 @@ Public Class Form1
         ofd.CheckPathExists = True
 
         If ofd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            fileName = ofd.FileName
-            Dim sr As New System.IO.StreamReader(fileName)
+            Dim sr As New System.IO.StreamReader(ofd.FileName)
             TextBox1.Text = sr.ReadLine()
             TextBox2.Text = sr.ReadLine()
             TextBox3.Text = sr.ReadLine()
